@@ -1,0 +1,3 @@
+Public Class ICW2
+
+End Class
