@@ -1,5 +1,3 @@
-Imports FoxOs.My
-
 'Ogni test parte da impostazioni azzerate e da istanze predefinite nuove dei form.
 Public Class ICWTests
     Implements IDisposable
